@@ -315,7 +315,7 @@ Public Class frmOC
 
             'Shoutcast will display NO RESULTS FOUND, if no radio stations are available
 
-            If InStr(Packet, "Nenhuma estação encontrada") Then
+            If InStr(Packet, "nenhuma estação encontrada") Then
                 ' TopMost is lowered around the message box so the box is not hidden behind the
                 ' form.
                 Me.TopMost = False
