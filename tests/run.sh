@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# The test command: builds the program, the tests and the station directory stand-in (stubs/),
+# starts the stand-in and runs the tests on a virtual display; the program's requests reach the
+# stand-in through http_proxy, as when it is started with start.sh.
+set -e
+cd "$(dirname "$0")/.."
+dotnet build stubs/StationDirectory.vbproj
+mono stubs/bin/Debug/net48/StationDirectory.exe & trap "kill $!" EXIT
+until (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null; do sleep 0.2; done
+MONO_IOMAP=all http_proxy=http://127.0.0.1:8765 xvfb-run -a dotnet test tests/WindowsApplication1.Tests.vbproj
