@@ -32,7 +32,6 @@ Module StationDirectory
         Dim Found As Integer = 0
         For Each Line As String In Stations
             Dim Field() As String = Line.Split(","c)
-            If Field.Length < 3 Then Continue For
             If Matches(Path, Field(1), Field(2)) Then
                 ' Directory pages link a station more than once: its name and a listen link.
                 Dim Link As String = "http://yp.shoutcast.com/sbin/tunein-station.pls?id=" & Field(0)

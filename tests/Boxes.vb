@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ' Runs a test's window work on one STA thread, as the program runs, and answers each modal box
 ' that the program opens there: a MsgBox is closed, an InputBox gets the next answer (Nothing
 ' presses Cancel). Each box is written down as "caption: text".
@@ -15,7 +12,7 @@ Friend Class Boxes
 
     Public Shared Sub Run(ByVal Body As Action(Of Boxes), ByVal ParamArray Answers() As String)
         Dim Failure As Exception = Nothing
-        Dim Worker As New Thread(Sub()
+        Dim Worker As New Threading.Thread(Sub()
                                      Dim B As New Boxes(Answers)
                                      Dim Tick As New System.Windows.Forms.Timer With {.Interval = 50}
                                      AddHandler Tick.Tick, AddressOf B.Answer
@@ -31,7 +28,7 @@ Friend Class Boxes
                                      End Try
                                  End Sub)
         Worker.IsBackground = True
-        Worker.SetApartmentState(ApartmentState.STA)
+        Worker.SetApartmentState(Threading.ApartmentState.STA)
         Worker.Start()
         If Not Worker.Join(60000) Then Throw New TimeoutException("a box was left open")
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
@@ -52,11 +49,11 @@ Friend Class Boxes
     End Property
 
     Public Shared Sub Click(ByVal Target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
     Public Shared Function Station(ByVal Form As WindowsApplication1.frmOC) As String
-        Return CStr(GetType(WindowsApplication1.frmOC).GetField("MUrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form))
+        Return CStr(GetType(WindowsApplication1.frmOC).GetField("MUrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Form))
     End Function
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
@@ -64,7 +61,7 @@ Friend Class Boxes
             VisibleAtBox.Add(Application.OpenForms.OfType(Of WindowsApplication1.frmOC)().Any(Function(f) f.Visible))
             Dim Input As TextBox = Box.Controls.OfType(Of TextBox)().FirstOrDefault()
             If Input Is Nothing Then
-                Seen.Add(Box.Text & ": " & CStr(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
+                Seen.Add(Box.Text & ": " & CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
                 Box.Close()
             Else
                 Seen.Add(Box.Text)

@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' The window's jobs, through frmOC as the program shows it.

@@ -1,5 +1,3 @@
-Imports WindowsApplication1.modOC
-
 ' modOC's list and file helpers, on files beside the program (Application.StartupPath).
 Public Class ModuleTests
 

@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 ' Genre lists, channels, Play/Stop and search, through frmOC, against the stand-in in stubs/
 ' (the test command starts it and sets http_proxy).
 Public Class StationTests

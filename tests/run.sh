@@ -6,5 +6,5 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build stubs/StationDirectory.vbproj
 mono stubs/bin/Debug/net48/StationDirectory.exe & trap "kill $!" EXIT
-until (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null; do sleep 0.2; done
+for i in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/8765) 2>/dev/null && break; sleep 0.2; done
 MONO_IOMAP=all http_proxy=http://127.0.0.1:8765 xvfb-run -a dotnet test tests/WindowsApplication1.Tests.vbproj
