@@ -52,6 +52,10 @@ Friend Class Boxes
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
     End Sub
 
+    Public Shared Function Shows(ByVal Box As PictureBox, ByVal Image As Image) As Boolean
+        Return CType(Box.Image, Bitmap).GetPixel(7, 7) = CType(Image, Bitmap).GetPixel(7, 7)
+    End Function
+
     Public Shared Function Station(ByVal Form As WindowsApplication1.frmOC) As String
         Return CStr(GetType(WindowsApplication1.frmOC).GetField("MUrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Form))
     End Function

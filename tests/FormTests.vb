@@ -3,16 +3,12 @@
 ' The window's jobs, through frmOC as the program shows it.
 Public Class FormTests
 
-    Private Shared Function Shows(ByVal Box As PictureBox, ByVal Image As Image) As Boolean
-        Return CType(Box.Image, Bitmap).GetPixel(7, 7) = CType(Image, Bitmap).GetPixel(7, 7)
-    End Function
-
     <Fact>
     Public Sub StartShowsUncheckedGenresAndTheSavedFavourites()
         Boxes.Run(Sub(B)
                       Dim Form = B.Show("Rock One   id=11111", "  Jazz Two   id=22222  ")
                       For n = 1 To 15
-                          Assert.True(Shows(CType(Form.Controls("PB" & n), PictureBox), Form.IList1.Images(2)))
+                          Assert.True(Boxes.Shows(CType(Form.Controls("PB" & n), PictureBox), Form.IList1.Images(2)))
                       Next
                       Assert.Equal({"Rock One   id=11111", "Jazz Two   id=22222"}, Form.mnuCStation.Items.Cast(Of String)())
                       Assert.Empty(B.Seen)

@@ -13,9 +13,8 @@ Public Class StationTests
                       Boxes.Click(Form.PB10)
                       Assert.Equal({"11901", "11902", "11903", "11904", "11906", "11907", "11908", "11910", "11911", "11912", "11913", "11915"}.Select(AddressOf Link), _
                                    Form.ListBox1.Items.Cast(Of String)())
-                      Dim Checked = CType(Form.IList1.Images(3), Bitmap).GetPixel(7, 7)
                       For n = 1 To 15
-                          Assert.Equal(n = 10, CType(CType(Form.Controls("PB" & n), PictureBox).Image, Bitmap).GetPixel(7, 7) = Checked)
+                          Assert.Equal(n = 10, Boxes.Shows(CType(Form.Controls("PB" & n), PictureBox), Form.IList1.Images(3)))
                       Next
                       Assert.Empty(B.Seen)
                   End Sub)
