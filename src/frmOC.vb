@@ -198,6 +198,8 @@ Public Class frmOC
     Private Sub mnuPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPlay.Click
         'Play selected station in the combo box
         ListInfo = CStr(mnuCStation.SelectedItem)
+        ' With nothing selected, or an entry with no "=", there is no id to play.
+        If InStr(ListInfo, Chr(61)) = 0 Then Exit Sub
         ' Saved favourites have the form "name   id=<MUrl>", so element 1 after splitting on "="
         ' (Chr(61)) is the station id.
         StationId = ListInfo.Split(Chr(61))
@@ -211,7 +213,7 @@ Public Class frmOC
         ' TopMost is dropped so the input box and message boxes are not hidden behind this form.
         Dim StName As String = InputBox("Informe o nome para a estação referência.", "Lista das Estações Favoritas.")
         ' InputBox returns an empty string when cancelled, so nothing is added then.
-        If Not StName = "" Or StName = " " Then
+        If Not (StName = "" Or StName = " ") Then
 
             'search for already existing name
             For i = 0 To mnuCStation.Items.Count - 1
@@ -306,12 +308,12 @@ Public Class frmOC
             'Response is the stream reader where the server response is held 
             rawResponse = Request.GetResponse()
             ' The whole page is read as UTF-8 and then lower-cased before any matching.
-            Dim response As New System.IO.StreamReader(rawResponse.GetResponseStream(), System.Text.Encoding.UTF8)
-            'read the stream and save to a memory object
-            Packet = LCase(response.ReadToEnd)
+            Using response As New System.IO.StreamReader(rawResponse.GetResponseStream(), System.Text.Encoding.UTF8)
+                'read the stream and save to a memory object
+                Packet = LCase(response.ReadToEnd)
 
-            'close the stream
-            response.Close()
+                'the stream is closed here, also when reading it fails
+            End Using
 
             'Shoutcast will display NO RESULTS FOUND, if no radio stations are available
 

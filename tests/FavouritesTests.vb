@@ -42,9 +42,11 @@ Public Class FavouritesTests
     End Sub
 
     <Fact>
-    Public Sub PlaySelectedPlaysTheSelectedEntrysId()
+    Public Sub PlaySelectedPlaysTheSelectedEntrysIdAndNothingWithoutOne()
         Boxes.Run(Sub(B)
                       Dim Form = B.Show("One   id=111", "Two   id=222")
+                      Form.mnuPlay.PerformClick()
+                      Assert.Null(Boxes.Station(Form))
                       Form.mnuCStation.SelectedIndex = 1
                       Form.mnuPlay.PerformClick()
                       Assert.Equal("222", Boxes.Station(Form))
