@@ -397,36 +397,36 @@ Public Class frmOC
         ' Every label is reset before one is highlighted, so only a single channel shows as
         ' active.
         SetLColors()
-        ' optC holds "1" to "10" as text, so each case compares against CStr(n).
+        ' optC holds "1" to "10" as text, so each case compares against text as well.
         Select Case optC
-            Case CStr(1)
+            Case "1"
                 Label16.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label16.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(2)
+            Case "2"
                 Label17.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label17.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(3)
+            Case "3"
                 Label18.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label18.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(4)
+            Case "4"
                 Label19.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label19.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(5)
+            Case "5"
                 Label20.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label20.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(6)
+            Case "6"
                 Label21.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label21.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(7)
+            Case "7"
                 Label22.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label22.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(8)
+            Case "8"
                 Label23.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label23.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(9)
+            Case "9"
                 Label24.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label24.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
-            Case CStr(10)
+            Case "10"
                 Label25.ForeColor = System.Drawing.Color.FromArgb(30, 36, 62)
                 Label25.BackColor = System.Drawing.Color.FromArgb(128, 128, 255)
         End Select
@@ -492,49 +492,49 @@ Public Class frmOC
         ListBox1.Items.Clear()
         'set selected station name
         Select Case optS
-            Case CStr(1)
+            Case "1"
                 PB1.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Hard%20Rock")
-            Case CStr(2)
+            Case "2"
                 PB2.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Hair%20Metal")
-            Case CStr(3)
+            Case "3"
                 PB3.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Heavy%20Metal")
-            Case CStr(4)
+            Case "4"
                 PB4.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Black%20Metal")
-            Case CStr(5)
+            Case "5"
                 PB5.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Grunge")
-            Case CStr(6)
+            Case "6"
                 PB6.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Goth")
-            Case CStr(7)
+            Case "7"
                 PB7.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Rap")
-            Case CStr(8)
+            Case "8"
                 PB8.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Electronic")
-            Case CStr(9)
+            Case "9"
                 PB9.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Easy%20Listening")
-            Case CStr(10)
+            Case "10"
                 PB10.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Pop")
-            Case CStr(11)
+            Case "11"
                 PB11.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/R&B%20and%20Urban")
-            Case CStr(12)
+            Case "12"
                 PB12.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/Country")
-            Case CStr(13)
+            Case "13"
                 PB13.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/80s")
-            Case CStr(14)
+            Case "14"
                 PB14.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/90s")
-            Case CStr(15)
+            Case "15"
                 PB15.Image = IList1.Images(3)
                 GetPaginaWeb("http://www.shoutcast.com/radio/00s")
         End Select
@@ -542,77 +542,77 @@ Public Class frmOC
 
     Private Sub PB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB1.Click
         ' optS must be set before SetEstacao runs, because that method reads it.
-        optS = CStr(1)
+        optS = "1"
         SetEstacao()
     End Sub
 
     Private Sub PB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB2.Click
-        optS = CStr(2)
+        optS = "2"
         SetEstacao()
     End Sub
 
     Private Sub PB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB3.Click
-        optS = CStr(3)
+        optS = "3"
         SetEstacao()
     End Sub
 
     Private Sub PB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB4.Click
-        optS = CStr(4)
+        optS = "4"
         SetEstacao()
     End Sub
 
     Private Sub PB5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB5.Click
-        optS = CStr(5)
+        optS = "5"
         SetEstacao()
     End Sub
 
     Private Sub PB6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB6.Click
-        optS = CStr(6)
+        optS = "6"
         SetEstacao()
     End Sub
 
     Private Sub PB7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB7.Click
-        optS = CStr(7)
+        optS = "7"
         SetEstacao()
     End Sub
 
     Private Sub PB8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB8.Click
-        optS = CStr(8)
+        optS = "8"
         SetEstacao()
     End Sub
 
     Private Sub PB9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB9.Click
-        optS = CStr(9)
+        optS = "9"
         SetEstacao()
     End Sub
 
     Private Sub PB10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB10.Click
-        optS = CStr(10)
+        optS = "10"
         SetEstacao()
     End Sub
 
     Private Sub PB11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB11.Click
-        optS = CStr(11)
+        optS = "11"
         SetEstacao()
     End Sub
 
     Private Sub PB12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB12.Click
-        optS = CStr(12)
+        optS = "12"
         SetEstacao()
     End Sub
 
     Private Sub PB13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB13.Click
-        optS = CStr(13)
+        optS = "13"
         SetEstacao()
     End Sub
 
     Private Sub PB14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB14.Click
-        optS = CStr(14)
+        optS = "14"
         SetEstacao()
     End Sub
 
     Private Sub PB15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB15.Click
-        optS = CStr(15)
+        optS = "15"
         SetEstacao()
     End Sub
 End Class
