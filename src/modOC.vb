@@ -112,11 +112,11 @@ Module modOC
         On Error GoTo ErrorCatch
         Dim s1 As String
         Dim s2 As String
-        Dim iCount As String
+        Dim iCount As Integer
         Dim x As Integer = 0
         Dim y As Integer = 1
 
-        iCount = CStr(listbox.Items.Count)
+        iCount = listbox.Items.Count
 
         Do
             s1 = CStr(listbox.Items(x))
@@ -137,7 +137,7 @@ Module modOC
 ErrorCatch:
 
         ' This is the number of entries removed, for example 10 before and 7 after gives 3.
-        iCount = CStr(CDbl(iCount) - listbox.Items.Count)
+        iCount = iCount - listbox.Items.Count
         ' Turning Sorted off does not restore the old order, so the entries stay sorted.
         listbox.Sorted = False
 
